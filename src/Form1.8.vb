@@ -156,9 +156,9 @@ Partial Public Class Form1
             sw.WriteLine(txtVG_Flav8.Text)
             sw.WriteLine(txtVG_Flav9.Text)
             sw.WriteLine(txtVG_Flav10.Text)
-            sw.WriteLine(PGVGflavck8)
-            sw.WriteLine(PGVGflavck9)
-            sw.WriteLine(PGVGflavck10)
+            sw.WriteLine(ckbx_0_8.CheckState)
+            sw.WriteLine(ckbx_0_9.CheckState)
+            sw.WriteLine(ckbx_0_10.CheckState)
             ' The last five lines hold the gram values that are current when the save runs.
             sw.WriteLine(NicGrams)
             sw.WriteLine(PgGrams)

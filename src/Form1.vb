@@ -234,17 +234,17 @@ Partial Public Class Form1
             txtFlav6Label.Text = inputFile.ReadLine 'Line 33
             txtPG_Flav6.Text = inputFile.ReadLine 'Line 34
             txtVG_Flav6.Text = inputFile.ReadLine 'Line 35
-            PGVGflavck6 = inputFile.ReadLine 'Line 36
+            ckbx_0_6.CheckState = inputFile.ReadLine 'Line 36
             txtFlavor7.Text = inputFile.ReadLine 'Line 37
             txtFlav7Label.Text = inputFile.ReadLine 'Line 38
             txtPG_Flav7.Text = inputFile.ReadLine 'Line 39
             txtVG_Flav7.Text = inputFile.ReadLine 'Line 40
-            PGVGflavck7 = inputFile.ReadLine 'Line 41
-            PGVGflavck1 = inputFile.ReadLine 'Line 42
-            PGVGflavck2 = inputFile.ReadLine 'Line 43
-            PGVGflavck3 = inputFile.ReadLine 'Line 44
-            PGVGflavck4 = inputFile.ReadLine 'Line 45
-            PGVGflavck5 = inputFile.ReadLine 'Line 46
+            ckbx_0_7.CheckState = inputFile.ReadLine 'Line 41
+            ckbx_0_1.CheckState = inputFile.ReadLine 'Line 42
+            ckbx_0_2.CheckState = inputFile.ReadLine 'Line 43
+            ckbx_0_3.CheckState = inputFile.ReadLine 'Line 44
+            ckbx_0_4.CheckState = inputFile.ReadLine 'Line 45
+            ckbx_0_5.CheckState = inputFile.ReadLine 'Line 46
             ' The rest of the file, line breaks included, becomes the comment.
             CommentBox.Text = inputFile.ReadToEnd
             inputFile.Close()
@@ -269,8 +269,7 @@ Partial Public Class Form1
             txtVG_Flav8.Text = inputFile2.ReadLine
             txtVG_Flav9.Text = inputFile2.ReadLine
             txtVG_Flav10.Text = inputFile2.ReadLine
-            ' Assigns the checkbox directly, unlike fields 1 to 7, which are only read into
-            ' PGVGflavck variables.
+            ' Assigns the checkboxes directly, as for flavours 1 to 7 above.
             ckbx_0_8.CheckState = inputFile2.ReadLine
             ckbx_0_9.CheckState = inputFile2.ReadLine
             ckbx_0_10.CheckState = inputFile2.ReadLine
