@@ -21,8 +21,9 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         ''' PrinterSettings and its page settings (landscape among them).
         ''' </summary>
         Public Sub Print()
-            Using image As New Bitmap(Form.Width, Form.Height), document As New PrintDocument()
-                Form.DrawToBitmap(image, New Rectangle(0, 0, image.Width, image.Height))
+            Using image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height), document As New PrintDocument()
+                Form.DrawToBitmap(image, New Rectangle(Point.Empty, Form.ClientSize))
+                DrawChildren(Form, Point.Empty, image)
                 document.PrinterSettings = PrinterSettings
                 document.DefaultPageSettings = PrinterSettings.DefaultPageSettings
                 AddHandler document.PrintPage,
@@ -33,6 +34,20 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
                     End Sub
                 document.Print()
             End Using
+        End Sub
+
+        ''' <summary>
+        ''' Mono's Control.DrawToBitmap paints a control without its children, so each visible child
+        ''' is drawn in turn at its place, from the bottom of the z-order up.
+        ''' </summary>
+        Private Shared Sub DrawChildren(ByVal parent As Control, ByVal origin As Point, ByVal image As Bitmap)
+            For i As Integer = parent.Controls.Count - 1 To 0 Step -1
+                Dim child As Control = parent.Controls(i)
+                If Not child.Visible Then Continue For
+                Dim at As New Point(origin.X + child.Left, origin.Y + child.Top)
+                child.DrawToBitmap(image, New Rectangle(at, child.Size))
+                DrawChildren(child, at, image)
+            Next
         End Sub
 
     End Class
