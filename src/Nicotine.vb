@@ -11,8 +11,9 @@ Public Class Nicotine
         txtNicWanted.Text = txtNicWanted.Text.Replace(",", ".")
         txtNicAmount.Text = txtNicAmount.Text.Replace(",", ".")
 
-        lbBase_ml.Text = Val(txtNicAmount.Text) * Val(txtNicWanted.Text) / Val(txtNicStrong.Text)
-        lbPGVG_ml.Text = Val(txtNicAmount.Text) - Val(lbBase_ml.Text)
+        Dim Base As Double = Val(txtNicAmount.Text) * Val(txtNicWanted.Text) / Val(txtNicStrong.Text)
+        lbBase_ml.Text = Base
+        lbPGVG_ml.Text = Val(txtNicAmount.Text) - Base
 
     End Sub
 

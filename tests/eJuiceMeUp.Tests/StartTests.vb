@@ -4,11 +4,8 @@ Public Class StartTests
 
     <Fact>
     Public Sub ProgramStartedFromItsFolderStaysUpWithoutErrors()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(dir)
-        File.Copy(Path.Combine(AppDir, "Default.dft"), Path.Combine(dir, "Default.dft"))
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(AppDir, "eJuiceMeUp.exe") & """") With {
-            .WorkingDirectory = dir, .UseShellExecute = False, .RedirectStandardError = True}
+            .WorkingDirectory = NewWorkDir(), .UseShellExecute = False, .RedirectStandardError = True}
         Using p As Process = Process.Start(info)
             Dim stderr = p.StandardError.ReadToEndAsync()
             Assert.False(p.WaitForExit(6000), "the program ended on its own")

@@ -9,16 +9,22 @@ Public Module Ui
     Public ReadOnly AppDir As String = AppDomain.CurrentDomain.BaseDirectory
 
     ''' <summary>
-    ''' A fresh Form1 default instance, shown, in a new working directory that holds the files the
-    ''' build output folder holds.
+    ''' A new folder that holds the files the build output folder holds beside the program.
     ''' </summary>
-    Friend Function StartMain() As eJuice_Me_Up.Form1
+    Public Function NewWorkDir() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dir)
         For Each name In {"Default.dft", "eJuice_Mixes.txt", "Flavor_Percentage.txt"}
             File.Copy(Path.Combine(AppDir, name), Path.Combine(dir, name))
         Next
-        Environment.CurrentDirectory = dir
+        Return dir
+    End Function
+
+    ''' <summary>
+    ''' A fresh Form1 default instance, shown, with a new work folder as the working directory.
+    ''' </summary>
+    Friend Function StartMain() As eJuice_Me_Up.Form1
+        Environment.CurrentDirectory = NewWorkDir()
         Return Restart()
     End Function
 
