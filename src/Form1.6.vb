@@ -256,15 +256,14 @@ Partial Public Class Form1
     Friend WithEvents ckPG1 As System.Windows.Forms.CheckBox
     Friend WithEvents ckVG1 As System.Windows.Forms.CheckBox
     ''' <summary>
-    ''' Keeps the two boxes mutually exclusive. Setting the other box to False raises its handler,
-    ''' which only clears this box if it is already unchecked, so both may end unchecked.
+    ''' Keeps the two boxes mutually exclusive: ticking one box unticks the other.
     ''' </summary>
     Private Sub ckPG1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckPG1.CheckedChanged
-        ckVG1.Checked = False
+        If ckPG1.Checked Then ckVG1.Checked = False
     End Sub
 
     Private Sub ckVG1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckVG1.CheckedChanged
-        ckPG1.Checked = False
+        If ckVG1.Checked Then ckPG1.Checked = False
     End Sub
 
     Private Sub FlavorPercentageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -28,18 +28,6 @@ Public Class CalculateTests
     End Sub
 
     <Fact>
-    Public Sub MaxPGAndMaxVGGiveTheWholeRestToOneSide()
-        Dim f = StartMain()
-        f.ckPG1.Checked = True
-        f.Button1.PerformClick()
-        Assert.Equal("8.8 0", Row(f.lbPG_ml, f.lbVG_ml))
-        f.ckPG1.Checked = False
-        f.ckVG1.Checked = True
-        f.Button1.PerformClick()
-        Assert.Equal("0 8.8", Row(f.lbPG_ml, f.lbVG_ml))
-    End Sub
-
-    <Fact>
     Public Sub ASideThatWouldFallBelowZeroIsZero()
         Dim f = StartMain()
         f.txtFlavor1.Text = "30"

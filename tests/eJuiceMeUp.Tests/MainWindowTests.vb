@@ -115,9 +115,13 @@ Public Class MainWindowTests
         Dim f = StartMain()
         f.ckPG1.Checked = True
         f.ckVG1.Checked = True
-        Assert.False(f.ckPG1.Checked)
+        Assert.Equal("False True", f.ckPG1.Checked & " " & f.ckVG1.Checked)
+        f.Button1.PerformClick()
+        Assert.Equal("0 8.8", f.lbPG_ml.Text & " " & f.lbVG_ml.Text)
         f.ckPG1.Checked = True
-        Assert.False(f.ckVG1.Checked)
+        Assert.Equal("True False", f.ckPG1.Checked & " " & f.ckVG1.Checked)
+        f.Button1.PerformClick()
+        Assert.Equal("8.8 0", f.lbPG_ml.Text & " " & f.lbVG_ml.Text)
     End Sub
 
     <Fact>
