@@ -20,25 +20,25 @@ Public Class FlavPercent
 
 
         ' Only a negative share falls back to 20; zero is kept and makes every amount 0.
-        If txtFlavOfAmt.Text < 0 Then
+        If Val(txtFlavOfAmt.Text) < 0 Then
             txtFlavOfAmt.Text = 20
         End If
 
 
         ' Each amount is percent times flavor share over 100, e.g. 50 at a share of 20 gives 10.
-        lbFlav1_Breakdown.Text = Val(txtFlav1_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav2_Breakdown.Text = Val(txtFlav2_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav3_Breakdown.Text = Val(txtFlav3_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav4_Breakdown.Text = Val(txtFlav4_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav5_Breakdown.Text = Val(txtFlav5_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav6_Breakdown.Text = Val(txtFlav6_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav7_Breakdown.Text = Val(txtFlav7_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav8_Breakdown.Text = Val(txtFlav8_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav9_Breakdown.Text = Val(txtFlav9_percent.Text * txtFlavOfAmt.Text / 100)
-        lbFlav10_Breakdown.Text = Val(txtFlav10_percent.Text * txtFlavOfAmt.Text / 100)
+        lbFlav1_Breakdown.Text = Val(txtFlav1_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav2_Breakdown.Text = Val(txtFlav2_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav3_Breakdown.Text = Val(txtFlav3_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav4_Breakdown.Text = Val(txtFlav4_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav5_Breakdown.Text = Val(txtFlav5_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav6_Breakdown.Text = Val(txtFlav6_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav7_Breakdown.Text = Val(txtFlav7_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav8_Breakdown.Text = Val(txtFlav8_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav9_Breakdown.Text = Val(txtFlav9_percent.Text) * Val(txtFlavOfAmt.Text) / 100
+        lbFlav10_Breakdown.Text = Val(txtFlav10_percent.Text) * Val(txtFlavOfAmt.Text) / 100
 
         ' Val reads only the leading number, with "." as the decimal point, so an empty box counts
-        ' as 0; the sum is only shown and never checked against 100.
+        ' as 0, here and above; the sum is only shown and never checked against 100.
         lbTotalPercent.Text = Val(txtFlav1_percent.Text) + Val(txtFlav2_percent.Text) + Val(txtFlav3_percent.Text) + Val(txtFlav4_percent.Text) + Val(txtFlav5_percent.Text) + Val(txtFlav6_percent.Text) + Val(txtFlav7_percent.Text) + Val(txtFlav8_percent.Text) + Val(txtFlav9_percent.Text) + Val(txtFlav10_percent.Text)
 
 

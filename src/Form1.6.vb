@@ -205,7 +205,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' The PG and VG boxes drive each other. Typing 30 in PG sets VG to 70, and VG then sets PG
     ''' back to "30". Because that text is unchanged, no further event fires and the exchange stops.
-    ''' Non-numeric text such as "-" makes CDbl throw.
+    ''' Non-numeric text such as "-" counts as 0, and the result is rounded to 10 decimals, so a
+    ''' typed 0.1 comes back as 0.1.
     ''' </summary>
     Private Sub txtVG_Ratio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtVG_Ratio.TextChanged
 
@@ -215,7 +216,7 @@ Partial Public Class Form1
             txtVG_Ratio.Text = 0
         End If
 
-        txtPG_Ratio.Text = 100 - CDbl(txtVG_Ratio.Text)
+        txtPG_Ratio.Text = Math.Round(100 - Val(txtVG_Ratio.Text), 10)
 
     End Sub
 
@@ -225,7 +226,7 @@ Partial Public Class Form1
             txtPG_Ratio.Text = 0
         End If
 
-        txtVG_Ratio.Text = 100 - CDbl(txtPG_Ratio.Text)
+        txtVG_Ratio.Text = Math.Round(100 - Val(txtPG_Ratio.Text), 10)
 
     End Sub
     Friend WithEvents Label41 As System.Windows.Forms.Label
@@ -242,7 +243,7 @@ Partial Public Class Form1
             txtPG_Ratio_Base.Text = 0
         End If
 
-        txtVG_Ratio_Base.Text = 100 - CDbl(txtPG_Ratio_Base.Text)
+        txtVG_Ratio_Base.Text = Math.Round(100 - Val(txtPG_Ratio_Base.Text), 10)
 
     End Sub
     Private Sub txtVG_Ratio_Base_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtVG_Ratio_Base.TextChanged
@@ -250,7 +251,7 @@ Partial Public Class Form1
             txtVG_Ratio_Base.Text = 0
         End If
 
-        txtPG_Ratio_Base.Text = 100 - CDbl(txtVG_Ratio_Base.Text)
+        txtPG_Ratio_Base.Text = Math.Round(100 - Val(txtVG_Ratio_Base.Text), 10)
 
     End Sub
     Friend WithEvents ckPG1 As System.Windows.Forms.CheckBox

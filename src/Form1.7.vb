@@ -26,14 +26,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Each of the ten flavours has a PG box and a VG box that are kept summing to 100, so PG 30
-    ''' gives VG 70. Its ckbx_0_ box overrides this and holds both at 0. Flavours 2 to 10 repeat
-    ''' this handler pair, so a rule change has to be made in all twenty handlers.
+    ''' gives VG 70. Text that is not a number counts as 0, and the result is rounded to 10
+    ''' decimals, so VG 0.1 gives PG 99.9 and comes back as 0.1. Its ckbx_0_ box overrides this and
+    ''' holds both at 0. Flavours 2 to 10 repeat this handler pair, so a rule change has to be made
+    ''' in all twenty handlers.
     ''' </summary>
     Private Sub txtPG_Flav1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPG_Flav1.TextChanged
 
-        ' CDbl cannot convert an empty string, so a cleared box becomes "0" first. That write
-        ' raises TextChanged again and runs this handler once more before the lines below
-        ' continue.
+        ' A cleared box becomes "0" first. That write raises TextChanged again and runs this
+        ' handler once more before the lines below continue.
         If txtPG_Flav1.Text = "" Then
             txtPG_Flav1.Text = 0
         End If
@@ -42,7 +43,7 @@ Partial Public Class Form1
             ' Writing VG raises its TextChanged, and that handler writes PG = 100 - VG back here.
             ' The exchange settles once a write leaves a box's text as it was. No range is
             ' enforced: PG 120 gives VG -20.
-            txtVG_Flav1.Text = 100 - CDbl(txtPG_Flav1.Text)
+            txtVG_Flav1.Text = Math.Round(100 - Val(txtPG_Flav1.Text), 10)
         End If
 
         ' This runs after the subtraction, so a checked box always wins over the derived value.
@@ -66,7 +67,7 @@ Partial Public Class Form1
         If ckbx_0_1.Checked = False Then
             ' Writing PG raises the PG handler, which recomputes VG from it. The rule that the two
             ' boxes sum to 100 holds whichever box was typed in.
-            txtPG_Flav1.Text = 100 - CDbl(txtVG_Flav1.Text)
+            txtPG_Flav1.Text = Math.Round(100 - Val(txtVG_Flav1.Text), 10)
         End If
 
         ' Because of this check, typing into either box while it is ticked snaps the box back to
@@ -87,7 +88,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_2.Checked = False Then
-            txtVG_Flav2.Text = 100 - CDbl(txtPG_Flav2.Text)
+            txtVG_Flav2.Text = Math.Round(100 - Val(txtPG_Flav2.Text), 10)
         End If
 
         If ckbx_0_2.Checked = True Then
@@ -103,7 +104,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_2.Checked = False Then
-            txtPG_Flav2.Text = 100 - CDbl(txtVG_Flav2.Text)
+            txtPG_Flav2.Text = Math.Round(100 - Val(txtVG_Flav2.Text), 10)
         End If
 
         If ckbx_0_2.Checked = True Then
@@ -122,7 +123,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_3.Checked = False Then
-            txtVG_Flav3.Text = 100 - CDbl(txtPG_Flav3.Text)
+            txtVG_Flav3.Text = Math.Round(100 - Val(txtPG_Flav3.Text), 10)
         End If
 
         If ckbx_0_3.Checked = True Then
@@ -138,7 +139,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_3.Checked = False Then
-            txtPG_Flav3.Text = 100 - CDbl(txtVG_Flav3.Text)
+            txtPG_Flav3.Text = Math.Round(100 - Val(txtVG_Flav3.Text), 10)
         End If
 
         If ckbx_0_3.Checked = True Then
@@ -154,7 +155,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_4.Checked = False Then
-            txtVG_Flav4.Text = 100 - CDbl(txtPG_Flav4.Text)
+            txtVG_Flav4.Text = Math.Round(100 - Val(txtPG_Flav4.Text), 10)
         End If
 
         If ckbx_0_4.Checked = True Then
@@ -170,7 +171,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_4.Checked = False Then
-            txtPG_Flav4.Text = 100 - CDbl(txtVG_Flav4.Text)
+            txtPG_Flav4.Text = Math.Round(100 - Val(txtVG_Flav4.Text), 10)
         End If
 
         If ckbx_0_4.Checked = True Then
@@ -186,7 +187,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_5.Checked = False Then
-            txtVG_Flav5.Text = 100 - CDbl(txtPG_Flav5.Text)
+            txtVG_Flav5.Text = Math.Round(100 - Val(txtPG_Flav5.Text), 10)
         End If
 
         If ckbx_0_5.Checked = True Then
@@ -202,7 +203,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_5.Checked = False Then
-            txtPG_Flav5.Text = 100 - CDbl(txtVG_Flav5.Text)
+            txtPG_Flav5.Text = Math.Round(100 - Val(txtVG_Flav5.Text), 10)
         End If
 
         If ckbx_0_5.Checked = True Then
@@ -225,7 +226,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_6.Checked = False Then
-            txtVG_Flav6.Text = 100 - CDbl(txtPG_Flav6.Text)
+            txtVG_Flav6.Text = Math.Round(100 - Val(txtPG_Flav6.Text), 10)
         End If
 
         If ckbx_0_6.Checked = True Then
@@ -247,7 +248,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_6.Checked = False Then
-            txtPG_Flav6.Text = 100 - CDbl(txtVG_Flav6.Text)
+            txtPG_Flav6.Text = Math.Round(100 - Val(txtVG_Flav6.Text), 10)
         End If
 
         If ckbx_0_6.Checked = True Then
@@ -267,7 +268,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_7.Checked = False Then
-            txtVG_Flav7.Text = 100 - CDbl(txtPG_Flav7.Text)
+            txtVG_Flav7.Text = Math.Round(100 - Val(txtPG_Flav7.Text), 10)
         End If
 
         If ckbx_0_7.Checked = True Then
@@ -287,7 +288,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_7.Checked = False Then
-            txtPG_Flav7.Text = 100 - CDbl(txtVG_Flav7.Text)
+            txtPG_Flav7.Text = Math.Round(100 - Val(txtVG_Flav7.Text), 10)
         End If
 
         If ckbx_0_7.Checked = True Then
@@ -306,7 +307,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_8.Checked = False Then
-            txtVG_Flav8.Text = 100 - CDbl(txtPG_Flav8.Text)
+            txtVG_Flav8.Text = Math.Round(100 - Val(txtPG_Flav8.Text), 10)
         End If
 
         If ckbx_0_8.Checked = True Then
@@ -322,7 +323,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_8.Checked = False Then
-            txtPG_Flav8.Text = 100 - CDbl(txtVG_Flav8.Text)
+            txtPG_Flav8.Text = Math.Round(100 - Val(txtVG_Flav8.Text), 10)
         End If
 
         If ckbx_0_8.Checked = True Then
@@ -338,7 +339,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_9.Checked = False Then
-            txtVG_Flav9.Text = 100 - CDbl(txtPG_Flav9.Text)
+            txtVG_Flav9.Text = Math.Round(100 - Val(txtPG_Flav9.Text), 10)
         End If
 
         If ckbx_0_9.Checked = True Then
@@ -354,7 +355,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_9.Checked = False Then
-            txtPG_Flav9.Text = 100 - CDbl(txtVG_Flav9.Text)
+            txtPG_Flav9.Text = Math.Round(100 - Val(txtVG_Flav9.Text), 10)
         End If
 
         If ckbx_0_9.Checked = True Then
@@ -370,7 +371,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_10.Checked = False Then
-            txtVG_Flav10.Text = 100 - CDbl(txtPG_Flav10.Text)
+            txtVG_Flav10.Text = Math.Round(100 - Val(txtPG_Flav10.Text), 10)
         End If
 
         If ckbx_0_10.Checked = True Then
@@ -386,7 +387,7 @@ Partial Public Class Form1
         End If
 
         If ckbx_0_10.Checked = False Then
-            txtPG_Flav10.Text = 100 - CDbl(txtVG_Flav10.Text)
+            txtPG_Flav10.Text = Math.Round(100 - Val(txtVG_Flav10.Text), 10)
         End If
 
         If ckbx_0_10.Checked = True Then

@@ -11,68 +11,69 @@ Public Class PV_Tune
         txtOhms.Text = txtOhms.Text.Replace(",", ".")
         txtAmps.Text = txtAmps.Text.Replace(",", ".")
 
-        ' Fields are compared as strings, not numbers. A field left at "0" fails, so only entered
-        ' values drive a step. Each step also reads results written by earlier steps, so the order
-        ' matters. For example, 4 V and 2 ohms give 8 W here, then 4 V, 2 ohms and 2 A further
-        ' down, all consistent.
-        If txtVolts.Text > "0" And txtOhms.Text > "0" Then
+        ' Fields are read with Val: the leading number, with "." as the decimal point, so ".5" is
+        ' 0.5 and "8 W" is 8. A field at 0 or without a number fails, so only entered values drive
+        ' a step. Each step also reads results written by earlier steps, so the order matters. For
+        ' example, 4 V and 2 ohms give 8 W here, then 4 V, 2 ohms and 2 A further down, all
+        ' consistent.
+        If Val(txtVolts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calulate Watts
-            txtWatts.Text = Val((txtVolts.Text * txtVolts.Text) / txtOhms.Text)
+            txtWatts.Text = Val((Val(txtVolts.Text) * Val(txtVolts.Text)) / Val(txtOhms.Text))
         End If
 
-        If txtVolts.Text > "0" And txtAmps.Text > "0" Then
+        If Val(txtVolts.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Watts
-            txtWatts.Text = Val(txtVolts.Text * txtAmps.Text)
+            txtWatts.Text = Val(Val(txtVolts.Text) * Val(txtAmps.Text))
         End If
 
-        If txtOhms.Text > "0" And txtAmps.Text > "0" Then
+        If Val(txtOhms.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Watts
-            txtWatts.Text = Val(txtOhms.Text * (txtAmps.Text * txtAmps.Text))
+            txtWatts.Text = Val(Val(txtOhms.Text) * (Val(txtAmps.Text) * Val(txtAmps.Text)))
         End If
 
-        If txtAmps.Text > "0" And txtOhms.Text > "0" Then
+        If Val(txtAmps.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Volts
-            txtVolts.Text = Val(txtOhms.Text * txtAmps.Text)
+            txtVolts.Text = Val(Val(txtOhms.Text) * Val(txtAmps.Text))
         End If
 
-        If txtAmps.Text > "0" And txtWatts.Text > "0" Then
+        If Val(txtAmps.Text) > 0 And Val(txtWatts.Text) > 0 Then
             'Calculate Volts
-            txtVolts.Text = Val(txtWatts.Text / txtAmps.Text)
+            txtVolts.Text = Val(Val(txtWatts.Text) / Val(txtAmps.Text))
         End If
 
-        If txtWatts.Text > "0" And txtOhms.Text > "0" Then
+        If Val(txtWatts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Volts
-            txtVolts.Text = Val(Math.Sqrt(txtWatts.Text * txtOhms.Text))
+            txtVolts.Text = Val(Math.Sqrt(Val(txtWatts.Text) * Val(txtOhms.Text)))
         End If
 
-        If txtVolts.Text > "0" And txtWatts.Text > "0" Then
+        If Val(txtVolts.Text) > 0 And Val(txtWatts.Text) > 0 Then
             'Calculate Ohms
-            txtOhms.Text = Val(txtVolts.Text * txtVolts.Text) / txtWatts.Text
+            txtOhms.Text = Val(Val(txtVolts.Text) * Val(txtVolts.Text)) / Val(txtWatts.Text)
         End If
 
-        If txtVolts.Text > "0" And txtAmps.Text > "0" Then
+        If Val(txtVolts.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Ohms
-            txtOhms.Text = Val(txtVolts.Text / txtAmps.Text)
+            txtOhms.Text = Val(Val(txtVolts.Text) / Val(txtAmps.Text))
         End If
 
-        If txtWatts.Text > "0" And txtAmps.Text > "0" Then
+        If Val(txtWatts.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Ohms
-            txtOhms.Text = Val(txtWatts.Text / (txtAmps.Text * txtAmps.Text))
+            txtOhms.Text = Val(Val(txtWatts.Text) / (Val(txtAmps.Text) * Val(txtAmps.Text)))
         End If
 
-        If txtWatts.Text > "0" And txtVolts.Text > "0" Then
+        If Val(txtWatts.Text) > 0 And Val(txtVolts.Text) > 0 Then
             'Calculate Amps
-            txtAmps.Text = Val(txtWatts.Text / txtVolts.Text)
+            txtAmps.Text = Val(Val(txtWatts.Text) / Val(txtVolts.Text))
         End If
 
-        If txtVolts.Text > "0" And txtOhms.Text > "0" Then
+        If Val(txtVolts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Amps
-            txtAmps.Text = Val(txtVolts.Text / txtOhms.Text)
+            txtAmps.Text = Val(Val(txtVolts.Text) / Val(txtOhms.Text))
         End If
 
-        If txtWatts.Text > "0" And txtOhms.Text > "0" Then
+        If Val(txtWatts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Amps
-            txtAmps.Text = Val(Math.Sqrt(txtWatts.Text / txtOhms.Text))
+            txtAmps.Text = Val(Math.Sqrt(Val(txtWatts.Text) / Val(txtOhms.Text)))
         End If
 
     End Sub

@@ -79,6 +79,10 @@ Public Class HelperWindowTests
         Assert.Equal("8 2", pv.txtWatts.Text & " " & pv.txtAmps.Text)
         pv.btnReset.PerformClick()
         Assert.Equal("0 0 0 0", String.Join(" ", pv.txtWatts.Text, pv.txtVolts.Text, pv.txtOhms.Text, pv.txtAmps.Text))
+        pv.txtWatts.Text = "8 W"
+        pv.txtOhms.Text = ".5"
+        pv.btnCalc.PerformClick()
+        Assert.Equal("8 W 2 0.5 4", String.Join(" ", pv.txtWatts.Text, pv.txtVolts.Text, pv.txtOhms.Text, pv.txtAmps.Text))
         pv.Close()
     End Sub
 
@@ -90,10 +94,14 @@ Public Class HelperWindowTests
         fp.txtFlavOfAmt.Text = "20"
         fp.txtFlav1_percent.Text = "50"
         fp.txtFlav2_percent.Text = "50"
+        fp.txtFlav3_percent.Text = ""
         fp.OK_Button.PerformClick()
-        Assert.Equal("10 10 100", String.Join(" ", fp.lbFlav1_Breakdown.Text, fp.lbFlav2_Breakdown.Text, fp.lbTotalPercent.Text))
+        Assert.Equal("10 10 0 100", String.Join(" ", fp.lbFlav1_Breakdown.Text, fp.lbFlav2_Breakdown.Text, fp.lbFlav3_Breakdown.Text, fp.lbTotalPercent.Text))
         fp.Button1.PerformClick()
         Assert.Equal("10 10", f.txtFlavor1.Text & " " & f.txtFlavor2.Text)
+        fp.txtFlavOfAmt.Text = ""
+        fp.OK_Button.PerformClick()
+        Assert.Equal("0 0", fp.lbFlav1_Breakdown.Text & " " & fp.lbFlav2_Breakdown.Text)
         fp.Close()
     End Sub
 

@@ -108,6 +108,11 @@ Public Class MainWindowTests
         f.txtPG_Flav7.Text = ""
         Assert.Equal("0", f.txtPG_Flav7.Text)
         Assert.Equal("100", f.txtVG_Flav7.Text)
+        f.txtPG_Flav2.Text = "-"
+        f.txtPG_Ratio.Text = "x"
+        Assert.Equal("0 100 0 100", String.Join(" ", f.txtPG_Flav2.Text, f.txtVG_Flav2.Text, f.txtPG_Ratio.Text, f.txtVG_Ratio.Text))
+        f.txtVG_Flav5.Text = "0.1"
+        Assert.Equal("99.9 0.1", f.txtPG_Flav5.Text & " " & f.txtVG_Flav5.Text)
     End Sub
 
     <Fact>
