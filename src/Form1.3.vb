@@ -12,8 +12,9 @@ Partial Class Form1
     Friend WithEvents Button2 As System.Windows.Forms.Button
     ''' <summary>
     ''' Asks whether to save before exiting. No ends at once, Cancel leaves the form open, and Yes
-    ''' saves the recipe to two files and then ends. ExitToolStripMenuItem_Click repeats this code,
-    ''' so any change to the file layout must be made in both places.
+    ''' saves the recipe to two files and then ends; cancelling the save dialog leaves the form open.
+    ''' ExitToolStripMenuItem_Click repeats this code, so any change to the file layout must be made
+    ''' in both places.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim s As IO.Stream
@@ -47,9 +48,7 @@ Partial Class Form1
             ' Default file extension
             MyDialog.Filter = "rec files (*.rec)|*.rec"
             MyDialog.FilterIndex = 2
-            ' Keeps the process's current directory unchanged by the dialog. The second file below
-            ' is opened by a relative name, so it is created in that current directory, not
-            ' necessarily next to the .rec file.
+            ' Keeps the process's current directory unchanged by the dialog.
             MyDialog.RestoreDirectory = True
             ' Pre-fills the dialog with the name of the last file saved.
             MyDialog.FileName = lbFileName.Text
@@ -132,6 +131,8 @@ Partial Class Form1
 
                 If Not (s Is Nothing) Then s.Close()
 
+            Else
+                Exit Sub
             End If
 
 
@@ -144,9 +145,10 @@ Partial Class Form1
             myFile = F.Substring(L + 1)
             lbFileName.Text = myFile
 
-            ' The companion file is the short name plus "2", such as "mix.rec2". It holds flavours
-            ' 8 to 10 and the computed gram totals, one value per line in this order.
-            Using SW As New IO.StreamWriter(myFile & "2")
+            ' The companion file is the full name plus "2", such as "C:\Recipes\mix.rec2", next to
+            ' the .rec file. It holds flavours 8 to 10 and the computed gram totals, one value per
+            ' line in this order.
+            Using SW As New IO.StreamWriter(F & "2")
 
                 SW.WriteLine(txtFlavor8.Text)
                 SW.WriteLine(txtFlavor9.Text)
@@ -296,6 +298,8 @@ Partial Class Form1
 
                 If Not (s Is Nothing) Then s.Close()
 
+            Else
+                Exit Sub
             End If
 
 
@@ -307,9 +311,9 @@ Partial Class Form1
             myFile = F.Substring(L + 1)
             lbFileName.Text = myFile
 
-            ' Opened by a relative name such as "mix.rec2", so it is created in the current
-            ' directory.
-            Using SW As New IO.StreamWriter(myFile & "2")
+            ' The full name plus "2", such as "C:\Recipes\mix.rec2", so it lands next to the .rec
+            ' file.
+            Using SW As New IO.StreamWriter(F & "2")
 
                 SW.WriteLine(txtFlavor8.Text)
                 SW.WriteLine(txtFlavor9.Text)

@@ -144,13 +144,14 @@ Partial Public Class Form1
             If myStream IsNot Nothing Then
                 myStream.Close()
             End If
+        Else
+            Exit Sub
         End If
 
         whole_name = saveFileDialog1.FileName
 
-        ' Strips the directory from the path. For example, "C:\mixes\lemon.rec" gives "lemon.rec",
-        ' so the companion file is "lemon.rec2". With no backslash, -1 + 1 = 0 keeps the whole
-        ' string.
+        ' Strips the directory from the path for the name shown. For example, "C:\mixes\lemon.rec"
+        ' gives "lemon.rec". With no backslash, -1 + 1 = 0 keeps the whole string.
         val = whole_name.LastIndexOf("\")
 
         First_name = whole_name.Substring(val + 1)
@@ -158,9 +159,9 @@ Partial Public Class Form1
         lbFileName.Text = First_name
 
 
-        ' The companion path is the bare file name, so it is resolved against the current working
-        ' directory, not the folder chosen in the dialog. Open looks it up the same way.
-        Using sr2 As New System.IO.StreamWriter(First_name & "2")
+        ' The companion path is the whole name plus "2", such as "C:\mixes\lemon.rec2", next to the
+        ' .rec file. Open looks it up the same way.
+        Using sr2 As New System.IO.StreamWriter(whole_name & "2")
 
             sr2.WriteLine(txtFlavor8.Text)
             sr2.WriteLine(txtFlavor9.Text)
@@ -209,27 +210,26 @@ Partial Public Class Form1
         Dim WholeName As String
         Dim IndexName As String
 
-        ' Clears every check box first. Boxes 8 to 10 are only set again if the companion file
-        ' exists, so without one they stay unchecked.
-        ckbx_0_1.CheckState = CheckState.Unchecked
-        ckbx_0_2.CheckState = CheckState.Unchecked
-        ckbx_0_3.CheckState = CheckState.Unchecked
-        ckbx_0_4.CheckState = CheckState.Unchecked
-        ckbx_0_5.CheckState = CheckState.Unchecked
-        ckbx_0_6.CheckState = CheckState.Unchecked
-        ckbx_0_7.CheckState = CheckState.Unchecked
-        ckbx_0_8.CheckState = CheckState.Unchecked
-        ckbx_0_9.CheckState = CheckState.Unchecked
-        ckbx_0_10.CheckState = CheckState.Unchecked
-        ckPG1.CheckState = CheckState.Unchecked
-        ckVG1.CheckState = CheckState.Unchecked
-
-
         openFileDialog1.Filter = "rec files (*.rec)|*.rec"
         openFileDialog1.FilterIndex = 2
         openFileDialog1.RestoreDirectory = True
 
         If (openFileDialog1.ShowDialog() = DialogResult.OK) Then
+
+            ' Clears every check box once a file is chosen. Boxes 8 to 10 are only set again if the
+            ' companion file exists, so without one they stay unchecked.
+            ckbx_0_1.CheckState = CheckState.Unchecked
+            ckbx_0_2.CheckState = CheckState.Unchecked
+            ckbx_0_3.CheckState = CheckState.Unchecked
+            ckbx_0_4.CheckState = CheckState.Unchecked
+            ckbx_0_5.CheckState = CheckState.Unchecked
+            ckbx_0_6.CheckState = CheckState.Unchecked
+            ckbx_0_7.CheckState = CheckState.Unchecked
+            ckbx_0_8.CheckState = CheckState.Unchecked
+            ckbx_0_9.CheckState = CheckState.Unchecked
+            ckbx_0_10.CheckState = CheckState.Unchecked
+            ckPG1.CheckState = CheckState.Unchecked
+            ckVG1.CheckState = CheckState.Unchecked
 
             myStream = openFileDialog1.OpenFile()
 
@@ -297,10 +297,12 @@ Partial Public Class Form1
             End If
 
 
+        Else
+            ' A cancelled dialog leaves the recipe as it was.
+            Exit Sub
         End If
 
-        ' The name shown is the file name alone. It is also the key used to find the companion
-        ' file.
+        ' The name shown is the file name alone. The companion file is the whole name plus "2".
         WholeName = openFileDialog1.FileName
 
         Index = WholeName.LastIndexOf("\")
@@ -311,38 +313,38 @@ Partial Public Class Form1
 
         ' Files saved without a companion still open. In that case flavours 8 to 10 and the gram
         ' values keep their current contents.
-        If My.Computer.FileSystem.FileExists(IndexName & "2") Then
+        If My.Computer.FileSystem.FileExists(WholeName & "2") Then
 
-            Dim fileReader As System.IO.StreamReader
-            fileReader = My.Computer.FileSystem.OpenTextFileReader(IndexName & "2")
+            Using fileReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(WholeName & "2")
 
-            txtFlavor8.Text = fileReader.ReadLine
-            txtFlavor9.Text = fileReader.ReadLine
-            txtFlavor10.Text = fileReader.ReadLine
+                txtFlavor8.Text = fileReader.ReadLine
+                txtFlavor9.Text = fileReader.ReadLine
+                txtFlavor10.Text = fileReader.ReadLine
 
-            txtFlav8Label.Text = fileReader.ReadLine
-            txtFlav9Label.Text = fileReader.ReadLine
-            txtFlav10Label.Text = fileReader.ReadLine
+                txtFlav8Label.Text = fileReader.ReadLine
+                txtFlav9Label.Text = fileReader.ReadLine
+                txtFlav10Label.Text = fileReader.ReadLine
 
-            txtPG_Flav8.Text = fileReader.ReadLine
-            txtPG_Flav9.Text = fileReader.ReadLine
-            txtPG_Flav10.Text = fileReader.ReadLine
+                txtPG_Flav8.Text = fileReader.ReadLine
+                txtPG_Flav9.Text = fileReader.ReadLine
+                txtPG_Flav10.Text = fileReader.ReadLine
 
-            txtVG_Flav8.Text = fileReader.ReadLine
-            txtVG_Flav9.Text = fileReader.ReadLine
-            txtVG_Flav10.Text = fileReader.ReadLine
+                txtVG_Flav8.Text = fileReader.ReadLine
+                txtVG_Flav9.Text = fileReader.ReadLine
+                txtVG_Flav10.Text = fileReader.ReadLine
 
-            ckbx_0_8.CheckState = fileReader.ReadLine
-            ckbx_0_9.CheckState = fileReader.ReadLine
-            ckbx_0_10.CheckState = fileReader.ReadLine
+                ckbx_0_8.CheckState = fileReader.ReadLine
+                ckbx_0_9.CheckState = fileReader.ReadLine
+                ckbx_0_10.CheckState = fileReader.ReadLine
 
-            NicGrams = fileReader.ReadLine
-            PgGrams = fileReader.ReadLine
-            VgGrams = fileReader.ReadLine
-            WaterGrams = fileReader.ReadLine
-            FlavGrams = fileReader.ReadLine
+                NicGrams = fileReader.ReadLine
+                PgGrams = fileReader.ReadLine
+                VgGrams = fileReader.ReadLine
+                WaterGrams = fileReader.ReadLine
+                FlavGrams = fileReader.ReadLine
 
-            fileReader.Close()
+                fileReader.Close()
+            End Using
 
         End If
 

@@ -116,6 +116,12 @@ Partial Public Class Form1
                 txtVG_Flav5.Text = myReader.ReadLine()
 
                 txtDrops.Text = myReader.ReadLine()
+                ckbx_0_1.CheckState = CInt(myReader.ReadLine())
+                ckbx_0_2.CheckState = CInt(myReader.ReadLine())
+                ckbx_0_3.CheckState = CInt(myReader.ReadLine())
+                ckbx_0_4.CheckState = CInt(myReader.ReadLine())
+                ckbx_0_5.CheckState = CInt(myReader.ReadLine())
+
                 txtFlavor6.Text = myReader.ReadLine()
                 txtFlav6Label.Text = myReader.ReadLine()
                 txtPG_Flav6.Text = myReader.ReadLine()
@@ -127,12 +133,6 @@ Partial Public Class Form1
                 txtPG_Flav7.Text = myReader.ReadLine()
                 txtVG_Flav7.Text = myReader.ReadLine()
                 ckbx_0_7.CheckState = CInt(myReader.ReadLine())
-
-                ckbx_0_1.CheckState = CInt(myReader.ReadLine())
-                ckbx_0_2.CheckState = CInt(myReader.ReadLine())
-                ckbx_0_3.CheckState = CInt(myReader.ReadLine())
-                ckbx_0_4.CheckState = CInt(myReader.ReadLine())
-                ckbx_0_5.CheckState = CInt(myReader.ReadLine())
 
 
                 ' The comment takes everything left in the file, so it must stay the last field.
@@ -154,37 +154,38 @@ Partial Public Class Form1
         filename = path.Substring(slashpos + 1)
         lbFileName.Text = filename
 
-        ' Check to see if tp10 for up to 10 flavors file exists. If it does, read in additional file
-        If My.Computer.FileSystem.FileExists(filename & "2") Then
-            Dim myTP10Reader As System.IO.StreamReader
-            myTP10Reader = My.Computer.FileSystem.OpenTextFileReader(filename & "2")
+        ' Check to see if tp10 for up to 10 flavors file exists next to the chosen file. If it does,
+        ' read in additional file
+        If My.Computer.FileSystem.FileExists(path & "2") Then
+            Using myTP10Reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(path & "2")
 
-            ' Companion layout: three amounts, three labels, three PG values, three VG values and
-            ' three checkbox states for flavours 8 to 10. Five gram values follow.
-            txtFlavor8.Text = myTP10Reader.ReadLine
-            txtFlavor9.Text = myTP10Reader.ReadLine
-            txtFlavor10.Text = myTP10Reader.ReadLine
-            txtFlav8Label.Text = myTP10Reader.ReadLine
-            txtFlav9Label.Text = myTP10Reader.ReadLine
-            txtFlav10Label.Text = myTP10Reader.ReadLine
-            txtPG_Flav8.Text = myTP10Reader.ReadLine
-            txtPG_Flav9.Text = myTP10Reader.ReadLine
-            txtPG_Flav10.Text = myTP10Reader.ReadLine
-            txtVG_Flav8.Text = myTP10Reader.ReadLine
-            txtVG_Flav9.Text = myTP10Reader.ReadLine
-            txtVG_Flav10.Text = myTP10Reader.ReadLine
-            ckbx_0_8.CheckState = CInt(myTP10Reader.ReadLine())
-            ckbx_0_9.CheckState = CInt(myTP10Reader.ReadLine())
-            ckbx_0_10.CheckState = CInt(myTP10Reader.ReadLine())
+                ' Companion layout: three amounts, three labels, three PG values, three VG values and
+                ' three checkbox states for flavours 8 to 10. Five gram values follow.
+                txtFlavor8.Text = myTP10Reader.ReadLine
+                txtFlavor9.Text = myTP10Reader.ReadLine
+                txtFlavor10.Text = myTP10Reader.ReadLine
+                txtFlav8Label.Text = myTP10Reader.ReadLine
+                txtFlav9Label.Text = myTP10Reader.ReadLine
+                txtFlav10Label.Text = myTP10Reader.ReadLine
+                txtPG_Flav8.Text = myTP10Reader.ReadLine
+                txtPG_Flav9.Text = myTP10Reader.ReadLine
+                txtPG_Flav10.Text = myTP10Reader.ReadLine
+                txtVG_Flav8.Text = myTP10Reader.ReadLine
+                txtVG_Flav9.Text = myTP10Reader.ReadLine
+                txtVG_Flav10.Text = myTP10Reader.ReadLine
+                ckbx_0_8.CheckState = CInt(myTP10Reader.ReadLine())
+                ckbx_0_9.CheckState = CInt(myTP10Reader.ReadLine())
+                ckbx_0_10.CheckState = CInt(myTP10Reader.ReadLine())
 
-            ' These five values are read as Double. A missing or non-numeric line throws.
-            NicGrams = CDbl(myTP10Reader.ReadLine())
-            PgGrams = CDbl(myTP10Reader.ReadLine())
-            VgGrams = CDbl(myTP10Reader.ReadLine())
-            WaterGrams = CDbl(myTP10Reader.ReadLine())
-            FlavGrams = CDbl(myTP10Reader.ReadLine())
+                ' These five values are read as Double. A missing or non-numeric line throws.
+                NicGrams = CDbl(myTP10Reader.ReadLine())
+                PgGrams = CDbl(myTP10Reader.ReadLine())
+                VgGrams = CDbl(myTP10Reader.ReadLine())
+                WaterGrams = CDbl(myTP10Reader.ReadLine())
+                FlavGrams = CDbl(myTP10Reader.ReadLine())
 
-            myTP10Reader.Close()
+                myTP10Reader.Close()
+            End Using
         End If
 
         ' Recalculates from whatever is now in the fields, whether loaded values or the defaults

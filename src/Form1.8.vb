@@ -101,23 +101,23 @@ Partial Public Class Form1
                 sw.WriteLine(txtVG_Flav4.Text)
                 sw.WriteLine(txtVG_Flav5.Text)
                 sw.WriteLine(txtDrops.Text)
-
-                sw.WriteLine(txtFlavor6.Text) 'percentage flavor base line 32
-                sw.WriteLine(txtFlav6Label.Text)
-                sw.WriteLine(txtPG_Flav6.Text)
-                sw.WriteLine(txtVG_Flav6.Text)
-                sw.WriteLine(ckbx_0_6.CheckState)
-
-                sw.WriteLine(txtFlavor7.Text) 'percentage flavor base line 37
-                sw.WriteLine(txtFlav7Label.Text)
-                sw.WriteLine(txtPG_Flav7.Text)
-                sw.WriteLine(txtVG_Flav7.Text)
-                sw.WriteLine(ckbx_0_7.CheckState)
                 sw.WriteLine(ckbx_0_1.CheckState)
                 sw.WriteLine(ckbx_0_2.CheckState)
                 sw.WriteLine(ckbx_0_3.CheckState)
                 sw.WriteLine(ckbx_0_4.CheckState)
                 sw.WriteLine(ckbx_0_5.CheckState)
+
+                sw.WriteLine(txtFlavor6.Text) 'percentage flavor base line 37
+                sw.WriteLine(txtFlav6Label.Text)
+                sw.WriteLine(txtPG_Flav6.Text)
+                sw.WriteLine(txtVG_Flav6.Text)
+                sw.WriteLine(ckbx_0_6.CheckState)
+
+                sw.WriteLine(txtFlavor7.Text) 'percentage flavor base line 42
+                sw.WriteLine(txtFlav7Label.Text)
+                sw.WriteLine(txtPG_Flav7.Text)
+                sw.WriteLine(txtVG_Flav7.Text)
+                sw.WriteLine(ckbx_0_7.CheckState)
                 sw.WriteLine(CommentBox.Text) 'recipe comments base line 47
 
 
@@ -137,11 +137,9 @@ Partial Public Class Form1
         index = loc.LastIndexOf("\")
         str2 = loc.Substring(index + 1)
         lbFileName.Text = str2
-        ' The file is opened by name only, with no folder, so it lands in the process's current
-        ' directory, not the folder picked in the dialog. Example: "C:\Mixes\Default.dft" gives
-        ' "Default.dft2" in the current directory. RestoreDirectory above resets the current
-        ' directory after the dialog closes.
-        Using sw As New System.IO.StreamWriter(str2 & "2")
+        ' The file is the whole name plus "2", next to the first file. Example:
+        ' "C:\Mixes\Default.dft" gives "C:\Mixes\Default.dft2".
+        Using sw As New System.IO.StreamWriter(loc & "2")
             ' Flavours 8 to 10 go here, grouped by field rather than by flavour: percentages,
             ' labels, PG, VG, then checkbox values.
             sw.WriteLine(txtFlavor8.Text)

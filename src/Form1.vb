@@ -7,7 +7,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Runs on every close attempt. Yes saves and then ends the program, No ends it without saving,
-    ''' and Cancel keeps the form open.
+    ''' and Cancel, or cancelling the save dialog, keeps the form open.
     ''' </summary>
     Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
@@ -103,6 +103,10 @@ Partial Public Class Form1
                 If myStream IsNot Nothing Then
                     myStream.Close()
                 End If
+            Else
+                ' A cancelled save dialog keeps the form open, as Cancel does.
+                e.Cancel = True
+                Exit Sub
             End If
 
             ' Keep only the part after the last backslash, e.g. "C:\mixes\berry.rec" gives
@@ -113,10 +117,9 @@ Partial Public Class Form1
             lbFileName.Text = NewFn
 
 
-            ' Flavours 8 to 10 go into a second file named after the first plus "2", e.g.
-            ' "berry.rec2". The name has no folder, so it is created in the current working
-            ' directory, not in the folder chosen in the dialog.
-            Using outputFile As New StreamWriter(NewFn + "2")
+            ' Flavours 8 to 10 and the gram values go into a second file named after the first plus
+            ' "2", e.g. "C:\mixes\berry.rec2", next to the first file.
+            Using outputFile As New StreamWriter(Fn + "2")
 
                 outputFile.WriteLine(txtFlavor8.Text)
                 outputFile.WriteLine(txtFlavor9.Text)
@@ -135,6 +138,11 @@ Partial Public Class Form1
                 outputFile.WriteLine(PGVGflavck8)
                 outputFile.WriteLine(PGVGflavck9)
                 outputFile.WriteLine(PGVGflavck10)
+                outputFile.WriteLine(NicGrams)
+                outputFile.WriteLine(PgGrams)
+                outputFile.WriteLine(VgGrams)
+                outputFile.WriteLine(WaterGrams)
+                outputFile.WriteLine(FlavGrams)
 
                 outputFile.Close()
             End Using
@@ -195,7 +203,8 @@ Partial Public Class Form1
         'Reads the default file at launch
         Using inputFile As New StreamReader(FileName)
             ' Each ReadLine takes the next line in order, so this sequence must match the line
-            ' layout of the file. Past the end of the file ReadLine returns Nothing.
+            ' layout of the file, which is the one every recipe writer uses, so a recipe saved
+            ' under this name loads here. Past the end of the file ReadLine returns Nothing.
             txtNicBase.Text = inputFile.ReadLine 'Line 1
             txtTargetNic.Text = inputFile.ReadLine 'Line 2
 
@@ -230,21 +239,21 @@ Partial Public Class Form1
             txtVG_Flav4.Text = inputFile.ReadLine 'Line 29
             txtVG_Flav5.Text = inputFile.ReadLine 'Line 30
             txtDrops.Text = inputFile.ReadLine 'Line 31
-            txtFlavor6.Text = inputFile.ReadLine 'Line 32
-            txtFlav6Label.Text = inputFile.ReadLine 'Line 33
-            txtPG_Flav6.Text = inputFile.ReadLine 'Line 34
-            txtVG_Flav6.Text = inputFile.ReadLine 'Line 35
-            ckbx_0_6.CheckState = inputFile.ReadLine 'Line 36
-            txtFlavor7.Text = inputFile.ReadLine 'Line 37
-            txtFlav7Label.Text = inputFile.ReadLine 'Line 38
-            txtPG_Flav7.Text = inputFile.ReadLine 'Line 39
-            txtVG_Flav7.Text = inputFile.ReadLine 'Line 40
-            ckbx_0_7.CheckState = inputFile.ReadLine 'Line 41
-            ckbx_0_1.CheckState = inputFile.ReadLine 'Line 42
-            ckbx_0_2.CheckState = inputFile.ReadLine 'Line 43
-            ckbx_0_3.CheckState = inputFile.ReadLine 'Line 44
-            ckbx_0_4.CheckState = inputFile.ReadLine 'Line 45
-            ckbx_0_5.CheckState = inputFile.ReadLine 'Line 46
+            ckbx_0_1.CheckState = inputFile.ReadLine 'Line 32
+            ckbx_0_2.CheckState = inputFile.ReadLine 'Line 33
+            ckbx_0_3.CheckState = inputFile.ReadLine 'Line 34
+            ckbx_0_4.CheckState = inputFile.ReadLine 'Line 35
+            ckbx_0_5.CheckState = inputFile.ReadLine 'Line 36
+            txtFlavor6.Text = inputFile.ReadLine 'Line 37
+            txtFlav6Label.Text = inputFile.ReadLine 'Line 38
+            txtPG_Flav6.Text = inputFile.ReadLine 'Line 39
+            txtVG_Flav6.Text = inputFile.ReadLine 'Line 40
+            ckbx_0_6.CheckState = inputFile.ReadLine 'Line 41
+            txtFlavor7.Text = inputFile.ReadLine 'Line 42
+            txtFlav7Label.Text = inputFile.ReadLine 'Line 43
+            txtPG_Flav7.Text = inputFile.ReadLine 'Line 44
+            txtVG_Flav7.Text = inputFile.ReadLine 'Line 45
+            ckbx_0_7.CheckState = inputFile.ReadLine 'Line 46
             ' The rest of the file, line breaks included, becomes the comment.
             CommentBox.Text = inputFile.ReadToEnd
             inputFile.Close()
@@ -256,32 +265,33 @@ Partial Public Class Form1
         ' Flavours 8 to 10 and the gram values come from the optional companion file
         ' "Default.dft2". If it is missing, those controls keep their designer values.
         If My.Computer.FileSystem.FileExists(FileName + "2") = True Then
-            Dim inputFile2 As StreamReader = My.Computer.FileSystem.OpenTextFileReader(FileName + "2")
-            txtFlavor8.Text = inputFile2.ReadLine
-            txtFlavor9.Text = inputFile2.ReadLine
-            txtFlavor10.Text = inputFile2.ReadLine
-            txtFlav8Label.Text = inputFile2.ReadLine
-            txtFlav9Label.Text = inputFile2.ReadLine
-            txtFlav10Label.Text = inputFile2.ReadLine
-            txtPG_Flav8.Text = inputFile2.ReadLine
-            txtPG_Flav9.Text = inputFile2.ReadLine
-            txtPG_Flav10.Text = inputFile2.ReadLine
-            txtVG_Flav8.Text = inputFile2.ReadLine
-            txtVG_Flav9.Text = inputFile2.ReadLine
-            txtVG_Flav10.Text = inputFile2.ReadLine
-            ' Assigns the checkboxes directly, as for flavours 1 to 7 above.
-            ckbx_0_8.CheckState = inputFile2.ReadLine
-            ckbx_0_9.CheckState = inputFile2.ReadLine
-            ckbx_0_10.CheckState = inputFile2.ReadLine
-            ' Val reads the leading number and always treats "." as the decimal point, e.g.
-            ' Val("12.5g") = 12.5. Text that does not start with a number, including an empty
-            ' line, gives 0.
-            NicGrams = Val(inputFile2.ReadLine)
-            PgGrams = Val(inputFile2.ReadLine)
-            VgGrams = Val(inputFile2.ReadLine)
-            WaterGrams = Val(inputFile2.ReadLine)
-            FlavGrams = Val(inputFile2.ReadLine)
-            inputFile2.Close()
+            Using inputFile2 As StreamReader = My.Computer.FileSystem.OpenTextFileReader(FileName + "2")
+                txtFlavor8.Text = inputFile2.ReadLine
+                txtFlavor9.Text = inputFile2.ReadLine
+                txtFlavor10.Text = inputFile2.ReadLine
+                txtFlav8Label.Text = inputFile2.ReadLine
+                txtFlav9Label.Text = inputFile2.ReadLine
+                txtFlav10Label.Text = inputFile2.ReadLine
+                txtPG_Flav8.Text = inputFile2.ReadLine
+                txtPG_Flav9.Text = inputFile2.ReadLine
+                txtPG_Flav10.Text = inputFile2.ReadLine
+                txtVG_Flav8.Text = inputFile2.ReadLine
+                txtVG_Flav9.Text = inputFile2.ReadLine
+                txtVG_Flav10.Text = inputFile2.ReadLine
+                ' Assigns the checkboxes directly, as for flavours 1 to 7 above.
+                ckbx_0_8.CheckState = inputFile2.ReadLine
+                ckbx_0_9.CheckState = inputFile2.ReadLine
+                ckbx_0_10.CheckState = inputFile2.ReadLine
+                ' Val reads the leading number and always treats "." as the decimal point, e.g.
+                ' Val("12.5g") = 12.5. Text that does not start with a number, including an empty
+                ' line, gives 0.
+                NicGrams = Val(inputFile2.ReadLine)
+                PgGrams = Val(inputFile2.ReadLine)
+                VgGrams = Val(inputFile2.ReadLine)
+                WaterGrams = Val(inputFile2.ReadLine)
+                FlavGrams = Val(inputFile2.ReadLine)
+                inputFile2.Close()
+            End Using
         End If
 
         ' Raises Button1's Click as if the user had pressed it, after every field has been filled

@@ -82,17 +82,56 @@ Public Class MainWindowTests
         Assert.Equal("3", f.lbNic_ml.Text)
     End Sub
 
-    <Theory>
-    <InlineData("No", 0, "")>
-    <InlineData("Cancel", 3, "True")>
-    Public Sub ExitAnsweredNoEndsTheProgramAndCancelKeepsIt(ByVal answer As String, ByVal code As Integer, ByVal output As String)
-        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(AppDir, "eJuiceMeUp.Tests.exe") & """ " & answer) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True}
+    ''' <summary>
+    ''' Runs the child process (Ui.Main) with these arguments in the folder and checks what it
+    ''' printed and its exit code.
+    ''' </summary>
+    Private Shared Sub RunChild(ByVal dir As String, ByVal args As String, ByVal code As Integer, ByVal output As String)
+        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(AppDir, "eJuiceMeUp.Tests.exe") & """ " & args) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = dir}
         Using p As Process = Process.Start(info)
             Assert.Equal(output, p.StandardOutput.ReadToEnd())
             Assert.True(p.WaitForExit(30000))
             Assert.Equal(code, p.ExitCode)
         End Using
+    End Sub
+
+    <Theory>
+    <InlineData("Exit No", 0, "")>
+    <InlineData("Exit Cancel", 3, "True")>
+    <InlineData("Exit Yes Cancel", 3, "True")>
+    <InlineData("Menu Yes Cancel", 3, "True")>
+    <InlineData("Close Yes Cancel", 3, "True")>
+    Public Sub ExitAnsweredNoEndsTheProgramAndCancelKeepsIt(ByVal args As String, ByVal code As Integer, ByVal output As String)
+        Dim dir As String = NewWorkDir()
+        RunChild(dir, args, code, output)
+        Assert.Empty(Directory.GetFiles(dir, "*2"))
+    End Sub
+
+    <Fact>
+    Public Sub SavedOnCloseUnderTheOfferedNameIsWhatTheNextStartLoads()
+        Dim dir As String = NewWorkDir()
+        RunChild(dir, "Close Yes " & Path.Combine(dir, "Default.dft") & " OK", 0, "")
+        Assert.True(File.Exists(Path.Combine(dir, "Default.dft2")))
+        Environment.CurrentDirectory = dir
+        Dim g = Restart()
+        Assert.Equal("", g.txtFlav6Label.Text)
+        Assert.Equal("100", g.txtPG_Flav6.Text)
+        Assert.Equal("1.21", g.lbNicGrams.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledSaveAndOpenLeaveTheRecipeAsItIs()
+        Dim f = StartMain()
+        f.ckbx_0_3.Checked = True
+        f.ckPG1.Checked = True
+        WhenOpened(Sub(d) Press(d, "Cancel"))
+        f.SaveToolStripMenuItem.PerformClick()
+        WhenOpened(Sub(d) Press(d, "Cancel"))
+        f.OpenToolStripMenuItem.PerformClick()
+        Assert.True(f.ckbx_0_3.Checked And f.ckPG1.Checked)
+        Assert.Equal("Default.dft", f.lbFileName.Text)
+        Assert.Empty(Directory.GetFiles(".", "*2"))
     End Sub
 
     <Fact>

@@ -87,16 +87,28 @@ Public Module Ui
     End Function
 
     ''' <summary>
-    ''' Child process: starts the main window, clicks Exit and answers "Save Before Exit?" with the
-    ''' button named in args(0). Exits with 3 if the program is still running afterwards.
+    ''' Child process: starts the main window in the current directory, then the Exit button
+    ''' (args(0) "Exit"), the Exit menu item ("Menu") or closing the window ("Close"), and answers
+    ''' the windows that open in turn with the rest of args: a button's text, or a file's full path.
+    ''' Exits with 3 if the program is still running afterwards.
     ''' </summary>
     Public Function Main(ByVal args As String()) As Integer
-        Dim f = StartMain()
-        WhenOpened(Sub(box) Press(box, args(0)))
-        f.Button2.PerformClick()
+        Dim f = Restart()
+        Answer(args, 1)
+        If args(0) = "Exit" Then f.Button2.PerformClick()
+        If args(0) = "Menu" Then f.ExitToolStripMenuItem.PerformClick()
+        If args(0) = "Close" Then f.Close()
         Console.Write(f.Visible)
         Environment.Exit(3)
         Return 3
     End Function
+
+    Private Sub Answer(ByVal answers As String(), ByVal i As Integer)
+        If i >= answers.Length Then Return
+        WhenOpened(Sub(w)
+                       Answer(answers, i + 1)
+                       If answers(i).StartsWith("/") Then ChooseFile(w, answers(i)) Else Press(w, answers(i))
+                   End Sub)
+    End Sub
 
 End Module
