@@ -59,20 +59,20 @@ Partial Public Class Form1
         ' Defaults are set before the dialog opens, so a cancelled dialog leaves a blank recipe.
         ' When a file is loaded, flavours 8 to 10 keep these defaults unless a companion file is
         ' found.
-        Dim saveFile As New OpenFileDialog
+        Dim openFile As New OpenFileDialog
 
         Dim StreamIn As System.IO.Stream
         Dim path As String
         Dim slashpos As Integer
         Dim filename As String
 
-        saveFile.Filter = "dft files (*.dft)|*.dft"
-        saveFile.FilterIndex = 2
-        saveFile.RestoreDirectory = True
+        openFile.Filter = "dft files (*.dft)|*.dft"
+        openFile.FilterIndex = 2
+        openFile.RestoreDirectory = True
 
-        If saveFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+        If openFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-            StreamIn = saveFile.OpenFile()
+            StreamIn = openFile.OpenFile()
             Using myReader As New System.IO.StreamReader(StreamIn)
 
                 ' The .dft format is positional, one value per line in exactly this order. Saving
@@ -149,42 +149,42 @@ Partial Public Class Form1
         End If
 
         ' Removes the directory names from open file dialog to extract filename
-        path = saveFile.FileName
+        path = openFile.FileName
         slashpos = path.LastIndexOf("\")
         filename = path.Substring(slashpos + 1)
         lbFileName.Text = filename
 
-        ' Check to see if tp10 for up to 10 flavors file exists next to the chosen file. If it does,
+        ' Check to see if the companion file for flavours 8 to 10 exists next to the chosen file. If it does,
         ' read in additional file
         If My.Computer.FileSystem.FileExists(path & "2") Then
-            Using myTP10Reader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(path & "2")
+            Using companionReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(path & "2")
 
                 ' Companion layout: three amounts, three labels, three PG values, three VG values and
                 ' three checkbox states for flavours 8 to 10. Five gram values follow.
-                txtFlavor8.Text = myTP10Reader.ReadLine
-                txtFlavor9.Text = myTP10Reader.ReadLine
-                txtFlavor10.Text = myTP10Reader.ReadLine
-                txtFlav8Label.Text = myTP10Reader.ReadLine
-                txtFlav9Label.Text = myTP10Reader.ReadLine
-                txtFlav10Label.Text = myTP10Reader.ReadLine
-                txtPG_Flav8.Text = myTP10Reader.ReadLine
-                txtPG_Flav9.Text = myTP10Reader.ReadLine
-                txtPG_Flav10.Text = myTP10Reader.ReadLine
-                txtVG_Flav8.Text = myTP10Reader.ReadLine
-                txtVG_Flav9.Text = myTP10Reader.ReadLine
-                txtVG_Flav10.Text = myTP10Reader.ReadLine
-                ckbx_0_8.CheckState = CInt(myTP10Reader.ReadLine())
-                ckbx_0_9.CheckState = CInt(myTP10Reader.ReadLine())
-                ckbx_0_10.CheckState = CInt(myTP10Reader.ReadLine())
+                txtFlavor8.Text = companionReader.ReadLine
+                txtFlavor9.Text = companionReader.ReadLine
+                txtFlavor10.Text = companionReader.ReadLine
+                txtFlav8Label.Text = companionReader.ReadLine
+                txtFlav9Label.Text = companionReader.ReadLine
+                txtFlav10Label.Text = companionReader.ReadLine
+                txtPG_Flav8.Text = companionReader.ReadLine
+                txtPG_Flav9.Text = companionReader.ReadLine
+                txtPG_Flav10.Text = companionReader.ReadLine
+                txtVG_Flav8.Text = companionReader.ReadLine
+                txtVG_Flav9.Text = companionReader.ReadLine
+                txtVG_Flav10.Text = companionReader.ReadLine
+                ckbx_0_8.CheckState = CInt(companionReader.ReadLine())
+                ckbx_0_9.CheckState = CInt(companionReader.ReadLine())
+                ckbx_0_10.CheckState = CInt(companionReader.ReadLine())
 
                 ' These five values are read as Double. A missing or non-numeric line throws.
-                NicGrams = CDbl(myTP10Reader.ReadLine())
-                PgGrams = CDbl(myTP10Reader.ReadLine())
-                VgGrams = CDbl(myTP10Reader.ReadLine())
-                WaterGrams = CDbl(myTP10Reader.ReadLine())
-                FlavGrams = CDbl(myTP10Reader.ReadLine())
+                NicGrams = CDbl(companionReader.ReadLine())
+                PgGrams = CDbl(companionReader.ReadLine())
+                VgGrams = CDbl(companionReader.ReadLine())
+                WaterGrams = CDbl(companionReader.ReadLine())
+                FlavGrams = CDbl(companionReader.ReadLine())
 
-                myTP10Reader.Close()
+                companionReader.Close()
             End Using
         End If
 

@@ -49,7 +49,7 @@ Partial Public Class Form1
 
         Dim myStream As System.IO.Stream
         Dim saveFileDialog1 As New SaveFileDialog()
-        Dim First_name As String
+        Dim fileName As String
         Dim whole_name As String
 
         ' Copies the flavour check states into the fields first, because those fields, not the
@@ -69,75 +69,75 @@ Partial Public Class Form1
         saveFileDialog1.FilterIndex = 2
         saveFileDialog1.RestoreDirectory = True
         saveFileDialog1.FileName = lbFileName.Text
-        Dim val As Integer
+        Dim index As Integer
 
         If (saveFileDialog1.ShowDialog() = DialogResult.OK) Then
 
             myStream = saveFileDialog1.OpenFile()
 
-            Using sr As New System.IO.StreamWriter(myStream)
+            Using sw As New System.IO.StreamWriter(myStream)
 
                 ' The line order here is the file format. OpenToolStripMenuItem_Click reads the
                 ' lines back by position, so any field added, removed or moved must be changed in
                 ' both methods in the same order.
-                sr.WriteLine(txtNicBase.Text)
-                sr.WriteLine(txtTargetNic.Text)
-                sr.WriteLine(txtAmount.Text)
-                sr.WriteLine(txtWater.Text)      '4
-                sr.WriteLine(txtFlavor1.Text)
-                sr.WriteLine(txtFlavor2.Text)
-                sr.WriteLine(txtFlavor3.Text)
-                sr.WriteLine(txtFlavor4.Text)
-                sr.WriteLine(txtFlavor5.Text)  '9
+                sw.WriteLine(txtNicBase.Text)
+                sw.WriteLine(txtTargetNic.Text)
+                sw.WriteLine(txtAmount.Text)
+                sw.WriteLine(txtWater.Text)      '4
+                sw.WriteLine(txtFlavor1.Text)
+                sw.WriteLine(txtFlavor2.Text)
+                sw.WriteLine(txtFlavor3.Text)
+                sw.WriteLine(txtFlavor4.Text)
+                sw.WriteLine(txtFlavor5.Text)  '9
 
-                sr.WriteLine(txtFlav1Label.Text)
-                sr.WriteLine(txtFlav2Label.Text)
-                sr.WriteLine(txtFlav3Label.Text)
-                sr.WriteLine(txtFlav4Label.Text)
-                sr.WriteLine(txtFlav5Label.Text)     '14
+                sw.WriteLine(txtFlav1Label.Text)
+                sw.WriteLine(txtFlav2Label.Text)
+                sw.WriteLine(txtFlav3Label.Text)
+                sw.WriteLine(txtFlav4Label.Text)
+                sw.WriteLine(txtFlav5Label.Text)     '14
 
-                sr.WriteLine(txtPG_Ratio.Text)
-                sr.WriteLine(txtVG_Ratio.Text)
-                sr.WriteLine(ckPG1.CheckState)
-                sr.WriteLine(ckVG1.CheckState)
-                sr.WriteLine(txtPG_Ratio_Base.Text)
-                sr.WriteLine(txtVG_Ratio_Base.Text)
-                sr.WriteLine(txtPG_Flav1.Text)
-                sr.WriteLine(txtPG_Flav2.Text)
-                sr.WriteLine(txtPG_Flav3.Text)
-                sr.WriteLine(txtPG_Flav4.Text)
-                sr.WriteLine(txtPG_Flav5.Text)
+                sw.WriteLine(txtPG_Ratio.Text)
+                sw.WriteLine(txtVG_Ratio.Text)
+                sw.WriteLine(ckPG1.CheckState)
+                sw.WriteLine(ckVG1.CheckState)
+                sw.WriteLine(txtPG_Ratio_Base.Text)
+                sw.WriteLine(txtVG_Ratio_Base.Text)
+                sw.WriteLine(txtPG_Flav1.Text)
+                sw.WriteLine(txtPG_Flav2.Text)
+                sw.WriteLine(txtPG_Flav3.Text)
+                sw.WriteLine(txtPG_Flav4.Text)
+                sw.WriteLine(txtPG_Flav5.Text)
 
-                sr.WriteLine(txtVG_Flav1.Text)
-                sr.WriteLine(txtVG_Flav2.Text)
-                sr.WriteLine(txtVG_Flav3.Text)
-                sr.WriteLine(txtVG_Flav4.Text)
-                sr.WriteLine(txtVG_Flav5.Text)
-                sr.WriteLine(txtDrops.Text)
-                sr.WriteLine(PGVGflavck1)
-                sr.WriteLine(PGVGflavck2)
-                sr.WriteLine(PGVGflavck3)
-                sr.WriteLine(PGVGflavck4)
-                sr.WriteLine(PGVGflavck5)
+                sw.WriteLine(txtVG_Flav1.Text)
+                sw.WriteLine(txtVG_Flav2.Text)
+                sw.WriteLine(txtVG_Flav3.Text)
+                sw.WriteLine(txtVG_Flav4.Text)
+                sw.WriteLine(txtVG_Flav5.Text)
+                sw.WriteLine(txtDrops.Text)
+                sw.WriteLine(PGVGflavck1)
+                sw.WriteLine(PGVGflavck2)
+                sw.WriteLine(PGVGflavck3)
+                sw.WriteLine(PGVGflavck4)
+                sw.WriteLine(PGVGflavck5)
 
-                sr.WriteLine(txtFlavor6.Text)
-                sr.WriteLine(txtFlav6Label.Text)
-                sr.WriteLine(txtPG_Flav6.Text)
-                sr.WriteLine(txtVG_Flav6.Text)
-                sr.WriteLine(PGVGflavck6)
+                sw.WriteLine(txtFlavor6.Text)
+                sw.WriteLine(txtFlav6Label.Text)
+                sw.WriteLine(txtPG_Flav6.Text)
+                sw.WriteLine(txtVG_Flav6.Text)
+                sw.WriteLine(PGVGflavck6)
 
-                sr.WriteLine(txtFlavor7.Text)
-                sr.WriteLine(txtFlav7Label.Text)
-                sr.WriteLine(txtPG_Flav7.Text)
-                sr.WriteLine(txtVG_Flav7.Text)
-                sr.WriteLine(PGVGflavck7)
+                sw.WriteLine(txtFlavor7.Text)
+                sw.WriteLine(txtFlav7Label.Text)
+                sw.WriteLine(txtPG_Flav7.Text)
+                sw.WriteLine(txtVG_Flav7.Text)
+                sw.WriteLine(PGVGflavck7)
 
                 ' The comment goes last, written without a trailing newline, because Open reads it
                 ' with ReadToEnd. This lets it span several lines and come back unchanged.
-                sr.Write(CommentBox.Text)
+                sw.Write(CommentBox.Text)
 
 
-                sr.Close()
+                sw.Close()
 
 
             End Using
@@ -152,45 +152,45 @@ Partial Public Class Form1
 
         ' Strips the directory from the path for the name shown. For example, "C:\mixes\lemon.rec"
         ' gives "lemon.rec". With no backslash, -1 + 1 = 0 keeps the whole string.
-        val = whole_name.LastIndexOf("\")
+        index = whole_name.LastIndexOf("\")
 
-        First_name = whole_name.Substring(val + 1)
+        fileName = whole_name.Substring(index + 1)
 
-        lbFileName.Text = First_name
+        lbFileName.Text = fileName
 
 
         ' The companion path is the whole name plus "2", such as "C:\mixes\lemon.rec2", next to the
         ' .rec file. Open looks it up the same way.
-        Using sr2 As New System.IO.StreamWriter(whole_name & "2")
+        Using sw2 As New System.IO.StreamWriter(whole_name & "2")
 
-            sr2.WriteLine(txtFlavor8.Text)
-            sr2.WriteLine(txtFlavor9.Text)
-            sr2.WriteLine(txtFlavor10.Text)
+            sw2.WriteLine(txtFlavor8.Text)
+            sw2.WriteLine(txtFlavor9.Text)
+            sw2.WriteLine(txtFlavor10.Text)
 
-            sr2.WriteLine(txtFlav8Label.Text)
-            sr2.WriteLine(txtFlav9Label.Text)
-            sr2.WriteLine(txtFlav10Label.Text)
+            sw2.WriteLine(txtFlav8Label.Text)
+            sw2.WriteLine(txtFlav9Label.Text)
+            sw2.WriteLine(txtFlav10Label.Text)
 
-            sr2.WriteLine(txtPG_Flav8.Text)
-            sr2.WriteLine(txtPG_Flav9.Text)
-            sr2.WriteLine(txtPG_Flav10.Text)
+            sw2.WriteLine(txtPG_Flav8.Text)
+            sw2.WriteLine(txtPG_Flav9.Text)
+            sw2.WriteLine(txtPG_Flav10.Text)
 
-            sr2.WriteLine(txtVG_Flav8.Text)
-            sr2.WriteLine(txtVG_Flav9.Text)
-            sr2.WriteLine(txtVG_Flav10.Text)
+            sw2.WriteLine(txtVG_Flav8.Text)
+            sw2.WriteLine(txtVG_Flav9.Text)
+            sw2.WriteLine(txtVG_Flav10.Text)
 
-            sr2.WriteLine(PGVGflavck8)
-            sr2.WriteLine(PGVGflavck9)
-            sr2.WriteLine(PGVGflavck10)
+            sw2.WriteLine(PGVGflavck8)
+            sw2.WriteLine(PGVGflavck9)
+            sw2.WriteLine(PGVGflavck10)
 
-            sr2.WriteLine(NicGrams)
-            sr2.WriteLine(PgGrams)
-            sr2.WriteLine(VgGrams)
-            sr2.WriteLine(WaterGrams)
-            sr2.WriteLine(FlavGrams)
+            sw2.WriteLine(NicGrams)
+            sw2.WriteLine(PgGrams)
+            sw2.WriteLine(VgGrams)
+            sw2.WriteLine(WaterGrams)
+            sw2.WriteLine(FlavGrams)
 
 
-            sr2.Close()
+            sw2.Close()
 
 
         End Using
@@ -208,7 +208,7 @@ Partial Public Class Form1
         Dim openFileDialog1 As New OpenFileDialog()
         Dim Index As Integer
         Dim WholeName As String
-        Dim IndexName As String
+        Dim fileName As String
 
         openFileDialog1.Filter = "rec files (*.rec)|*.rec"
         openFileDialog1.FilterIndex = 2
@@ -307,9 +307,9 @@ Partial Public Class Form1
 
         Index = WholeName.LastIndexOf("\")
 
-        IndexName = WholeName.Substring(Index + 1)
+        fileName = WholeName.Substring(Index + 1)
 
-        lbFileName.Text = IndexName
+        lbFileName.Text = fileName
 
         ' Files saved without a companion still open. In that case flavours 8 to 10 and the gram
         ' values keep their current contents.

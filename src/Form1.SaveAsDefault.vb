@@ -56,10 +56,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SaveAsDefaultToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsDefaultToolStripMenuItem.Click
         Dim dft As New SaveFileDialog()
-        Dim io2Stream As System.IO.Stream
+        Dim myStream As System.IO.Stream
         Dim loc As String
         Dim index As Integer
-        Dim str2 As String
+        Dim fileName As String
 
         dft.Filter = "dft files (*.dft)|*.dft"
         dft.FilterIndex = 2
@@ -67,8 +67,8 @@ Partial Public Class Form1
         dft.FileName = "Default.dft"
 
         If dft.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            io2Stream = dft.OpenFile()
-            Using sw As New System.IO.StreamWriter(io2Stream)
+            myStream = dft.OpenFile()
+            Using sw As New System.IO.StreamWriter(myStream)
 
                 sw.WriteLine(txtNicBase.Text) 'strongest strength nicotine base line 1
                 sw.WriteLine(txtTargetNic.Text) 'strength nic target base line 2
@@ -123,8 +123,8 @@ Partial Public Class Form1
 
                 sw.Close()
             End Using
-            If (io2Stream IsNot Nothing) Then
-                io2Stream.Close()
+            If (myStream IsNot Nothing) Then
+                myStream.Close()
             End If
         Else
             ' On cancel, nothing is written, lbFileName keeps its old text and the second file is
@@ -135,8 +135,8 @@ Partial Public Class Form1
         loc = dft.FileName
         ' If the name has no backslash, index is -1 and Substring(0) keeps the whole name.
         index = loc.LastIndexOf("\")
-        str2 = loc.Substring(index + 1)
-        lbFileName.Text = str2
+        fileName = loc.Substring(index + 1)
+        lbFileName.Text = fileName
         ' The file is the whole name plus "2", next to the first file. Example:
         ' "C:\Mixes\Default.dft" gives "C:\Mixes\Default.dft2".
         Using sw As New System.IO.StreamWriter(loc & "2")

@@ -164,29 +164,29 @@ Partial Public Class Form1
         ' A relative name, resolved against the current working directory. StreamReader throws if
         ' Default.dft is not there, so the form cannot finish loading without it.
         Dim FileName As String = "Default.dft"
-        Dim toolltip1 As New ToolTip()
+        Dim toolTip1 As New ToolTip()
 
         ' Set up the delays for the ToolTip.
-        toolltip1.AutoPopDelay = 3000
+        toolTip1.AutoPopDelay = 3000
         ' Times are in milliseconds.
-        toolltip1.InitialDelay = 500
-        toolltip1.ReshowDelay = 300
+        toolTip1.InitialDelay = 500
+        toolTip1.ReshowDelay = 300
         ' Force the ToolTip text to be displayed whether or not the form is active.
-        toolltip1.ShowAlways = True
+        toolTip1.ShowAlways = True
 
         ' Set up the ToolTip text for the Object.
-        toolltip1.SetToolTip(Label44, "Most Flavoring is 100% PG")
-        toolltip1.SetToolTip(Label46, "Most Flavoring is 100% PG")
-        toolltip1.SetToolTip(Label18, "ml's are more accurate than drops")
-        toolltip1.SetToolTip(txtDrops, "ml's are more accurate than drops")
-        toolltip1.SetToolTip(txtPG_Flav1, "Most Flavoring is 100% PG")
-        toolltip1.SetToolTip(txtVG_Flav1, "Most Flavoring is 100% PG")
-        toolltip1.SetToolTip(txtPG_Ratio_Base, "What your UnFlavored Nic is")
-        toolltip1.SetToolTip(txtVG_Ratio_Base, "What your UnFlavored Nic is")
-        toolltip1.SetToolTip(txtPG_Ratio, "What you want your eJuice Ratio to be")
-        toolltip1.SetToolTip(txtVG_Ratio, "What you want your eJuice Ratio to be")
-        toolltip1.SetToolTip(txtNicBase, "Enter your unflavored Nic strength")
-        toolltip1.SetToolTip(txtTargetNic, "What you want your recipe Nic strength to be")
+        toolTip1.SetToolTip(Label44, "Most Flavoring is 100% PG")
+        toolTip1.SetToolTip(Label46, "Most Flavoring is 100% PG")
+        toolTip1.SetToolTip(Label18, "ml's are more accurate than drops")
+        toolTip1.SetToolTip(txtDrops, "ml's are more accurate than drops")
+        toolTip1.SetToolTip(txtPG_Flav1, "Most Flavoring is 100% PG")
+        toolTip1.SetToolTip(txtVG_Flav1, "Most Flavoring is 100% PG")
+        toolTip1.SetToolTip(txtPG_Ratio_Base, "What your UnFlavored Nic is")
+        toolTip1.SetToolTip(txtVG_Ratio_Base, "What your UnFlavored Nic is")
+        toolTip1.SetToolTip(txtPG_Ratio, "What you want your eJuice Ratio to be")
+        toolTip1.SetToolTip(txtVG_Ratio, "What you want your eJuice Ratio to be")
+        toolTip1.SetToolTip(txtNicBase, "Enter your unflavored Nic strength")
+        toolTip1.SetToolTip(txtTargetNic, "What you want your recipe Nic strength to be")
         ''End ToolTips
 
         PGVGflavck1 = ckbx_0_1.CheckState
