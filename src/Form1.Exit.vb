@@ -22,9 +22,7 @@ Partial Class Form1
         Dim L As Integer
         Dim myFile As String
 
-        Dim MSS As MsgBoxStyle = MsgBoxStyle.YesNoCancel
-
-        Dim Result As MsgBoxResult = MsgBox("       Save Before Exit?", MSS, "Save / Exit / Cancel")
+        Dim Result As MsgBoxResult = MsgBox("       Save Before Exit?", MsgBoxStyle.YesNoCancel, "Save / Exit / Cancel")
         ' End stops the program immediately without closing the form normally, so nothing later in
         ' this handler runs.
         If Result = MsgBoxResult.No Then
@@ -195,9 +193,7 @@ Partial Class Form1
         Dim L As Integer
         Dim myFile As String
 
-        Dim MSS As MsgBoxStyle = MsgBoxStyle.YesNoCancel
-
-        Dim Result As MsgBoxResult = MsgBox("        Save Before Exit?", MSS, "Save / Exit / Cancel")
+        Dim Result As MsgBoxResult = MsgBox("        Save Before Exit?", MsgBoxStyle.YesNoCancel, "Save / Exit / Cancel")
         If Result = MsgBoxResult.No Then
             End
         ElseIf Result = MsgBoxResult.Yes Then

@@ -260,7 +260,7 @@ Partial Public Class Form1
         End Using
 
         ' Shown as the current recipe name and used as the default name when saving on close.
-        lbFileName.Text = "Default.dft"
+        lbFileName.Text = FileName
 
         ' Flavours 8 to 10 and the gram values come from the optional companion file
         ' "Default.dft2". If it is missing, those controls keep their designer values.

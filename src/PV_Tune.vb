@@ -17,63 +17,63 @@ Public Class PV_Tune
         ' example, 4 V and 2 ohms give 8 W here, then 4 V, 2 ohms and 2 A further down, all
         ' consistent.
         If Val(txtVolts.Text) > 0 And Val(txtOhms.Text) > 0 Then
-            'Calulate Watts
-            txtWatts.Text = Val((Val(txtVolts.Text) * Val(txtVolts.Text)) / Val(txtOhms.Text))
+            'Calculate Watts
+            txtWatts.Text = Val(txtVolts.Text) * Val(txtVolts.Text) / Val(txtOhms.Text)
         End If
 
         If Val(txtVolts.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Watts
-            txtWatts.Text = Val(Val(txtVolts.Text) * Val(txtAmps.Text))
+            txtWatts.Text = Val(txtVolts.Text) * Val(txtAmps.Text)
         End If
 
         If Val(txtOhms.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Watts
-            txtWatts.Text = Val(Val(txtOhms.Text) * (Val(txtAmps.Text) * Val(txtAmps.Text)))
+            txtWatts.Text = Val(txtOhms.Text) * (Val(txtAmps.Text) * Val(txtAmps.Text))
         End If
 
         If Val(txtAmps.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Volts
-            txtVolts.Text = Val(Val(txtOhms.Text) * Val(txtAmps.Text))
+            txtVolts.Text = Val(txtOhms.Text) * Val(txtAmps.Text)
         End If
 
         If Val(txtAmps.Text) > 0 And Val(txtWatts.Text) > 0 Then
             'Calculate Volts
-            txtVolts.Text = Val(Val(txtWatts.Text) / Val(txtAmps.Text))
+            txtVolts.Text = Val(txtWatts.Text) / Val(txtAmps.Text)
         End If
 
         If Val(txtWatts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Volts
-            txtVolts.Text = Val(Math.Sqrt(Val(txtWatts.Text) * Val(txtOhms.Text)))
+            txtVolts.Text = Math.Sqrt(Val(txtWatts.Text) * Val(txtOhms.Text))
         End If
 
         If Val(txtVolts.Text) > 0 And Val(txtWatts.Text) > 0 Then
             'Calculate Ohms
-            txtOhms.Text = Val(Val(txtVolts.Text) * Val(txtVolts.Text)) / Val(txtWatts.Text)
+            txtOhms.Text = Val(txtVolts.Text) * Val(txtVolts.Text) / Val(txtWatts.Text)
         End If
 
         If Val(txtVolts.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Ohms
-            txtOhms.Text = Val(Val(txtVolts.Text) / Val(txtAmps.Text))
+            txtOhms.Text = Val(txtVolts.Text) / Val(txtAmps.Text)
         End If
 
         If Val(txtWatts.Text) > 0 And Val(txtAmps.Text) > 0 Then
             'Calculate Ohms
-            txtOhms.Text = Val(Val(txtWatts.Text) / (Val(txtAmps.Text) * Val(txtAmps.Text)))
+            txtOhms.Text = Val(txtWatts.Text) / (Val(txtAmps.Text) * Val(txtAmps.Text))
         End If
 
         If Val(txtWatts.Text) > 0 And Val(txtVolts.Text) > 0 Then
             'Calculate Amps
-            txtAmps.Text = Val(Val(txtWatts.Text) / Val(txtVolts.Text))
+            txtAmps.Text = Val(txtWatts.Text) / Val(txtVolts.Text)
         End If
 
         If Val(txtVolts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Amps
-            txtAmps.Text = Val(Val(txtVolts.Text) / Val(txtOhms.Text))
+            txtAmps.Text = Val(txtVolts.Text) / Val(txtOhms.Text)
         End If
 
         If Val(txtWatts.Text) > 0 And Val(txtOhms.Text) > 0 Then
             'Calculate Amps
-            txtAmps.Text = Val(Math.Sqrt(Val(txtWatts.Text) / Val(txtOhms.Text)))
+            txtAmps.Text = Math.Sqrt(Val(txtWatts.Text) / Val(txtOhms.Text))
         End If
 
     End Sub
