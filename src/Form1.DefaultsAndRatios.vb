@@ -154,8 +154,8 @@ Partial Public Class Form1
         filename = path.Substring(slashpos + 1)
         lbFileName.Text = filename
 
-        ' Check to see if the companion file for flavours 8 to 10 exists next to the chosen file. If it does,
-        ' read in additional file
+        ' Check to see if the companion file for flavours 8 to 10 exists next to the chosen file. If
+        ' it does, read in additional file
         If My.Computer.FileSystem.FileExists(path & "2") Then
             Using companionReader As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(path & "2")
 
