@@ -90,8 +90,11 @@ Public Class MainWindowTests
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(AppDir, "eJuiceMeUp.Tests.exe") & """ " & args) With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = dir}
         Using p As Process = Process.Start(info)
-            Assert.Equal(output, p.StandardOutput.ReadToEnd())
-            Assert.True(p.WaitForExit(30000))
+            Dim printed = p.StandardOutput.ReadToEndAsync()
+            Dim ended As Boolean = p.WaitForExit(30000)
+            If Not ended Then p.Kill()
+            Assert.True(ended, "the child process did not end")
+            Assert.Equal(output, printed.Result)
             Assert.Equal(code, p.ExitCode)
         End Using
     End Sub
